@@ -707,11 +707,11 @@ Public NotInheritable Class MediaBrowserForm
     ''' </summary>
     Private Sub SaveButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
 
-        ' TrimEnd on both sides stops a trailing backslash from counting as a rename. For example,
+        ' TrimEnd on both sides stops a trailing separator from counting as a rename. For example,
         ' parent "C:\Mods" and name "A" give "C:\Mods\A", which equals a FullName of "C:\Mods\A\"
         ' once trimmed. folder.Parent is Nothing for a drive root, so the folder must not be a
         ' root.
-        If Not Path.Combine(Me.folder.Parent.FullName, Me.FolderNameBox.Text).TrimEnd("\"c) = Me.folder.FullName.TrimEnd("\"c) Then
+        If Not Path.Combine(Me.folder.Parent.FullName, Me.FolderNameBox.Text).TrimEnd(Path.DirectorySeparatorChar) = Me.folder.FullName.TrimEnd(Path.DirectorySeparatorChar) Then
             ' The move throws IOException when a directory of the new name already exists. Save
             ' then stops before any of the copies below.
             Me.folder.MoveTo(Path.Combine(Me.folder.Parent.FullName, Me.FolderNameBox.Text))

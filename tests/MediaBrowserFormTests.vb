@@ -114,7 +114,8 @@ Public Class MediaBrowserFormTests
     <Fact>
     Public Sub SaveWithTheNameAndPosterUnchangedLeavesTheFolderInPlace()
         Dim folder As String = MakeFolder("Mod F", True)
-        Dim form As MediaBrowserForm = Open(folder)
+        ' A trailing separator, as a shell's completion of the folder name gives it.
+        Dim form As MediaBrowserForm = Open(folder & Path.DirectorySeparatorChar)
         form.SaveButton.Enabled = True
         form.PictureFileDialog.FileName = PosterPath(folder)
 
