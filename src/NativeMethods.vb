@@ -30,8 +30,8 @@ Public NotInheritable Class NativeMethods
     End Sub
 
     <DllImport("dwmapi.dll", CharSet:=CharSet.Auto)> _
-    Public Shared Sub DwmExtendFrameIntoClientArea(ByVal hwnd As IntPtr, ByRef pMarInset As WindowMargins)
-    End Sub
+    Public Shared Function DwmExtendFrameIntoClientArea(ByVal hwnd As IntPtr, ByRef pMarInset As WindowMargins) As Integer
+    End Function
 
     Public Shared Function IsCompositionEnabled()
         Try
@@ -47,12 +47,12 @@ Public NotInheritable Class NativeMethods
     End Function
 
     ''' <summary>
-    ''' Returns False instead of throwing when the native call cannot be made.
+    ''' Returns False instead of throwing when the native call cannot be made, and False when it
+    ''' returns a failure code, as it does while desktop composition is off.
     ''' </summary>
     Public Shared Function ExtendFrameIntoClientArea(ByVal hwnd As IntPtr, ByVal Margin As WindowMargins)
         Try
-            DwmExtendFrameIntoClientArea(hwnd, Margin)
-            Return True
+            Return DwmExtendFrameIntoClientArea(hwnd, Margin) >= 0
         Catch
             Return False
         End Try
