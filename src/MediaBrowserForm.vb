@@ -71,12 +71,13 @@ Public NotInheritable Class MediaBrowserForm
             Me.ToolStrip.Renderer = New GlassToolStripRenderer
         End If
         ' The poster must exist at this fixed path under the folder. FileMode.Open throws
-        ' otherwise, and the rest of this handler does not run. The poster is read through a
-        ' stream that is closed straight after, rather than held open by Image.FromFile, so
+        ' otherwise, and the rest of this handler does not run. The poster is copied into a
+        ' Bitmap of its own, which needs no stream, and the stream is closed on leaving the Using
+        ' block even when the file is no image, rather than held open by Image.FromFile, so
         ' SaveButton_Click can overwrite the file.
-        Dim stream As New FileStream(Path.Combine(Me.folder.FullName, StringDecryptor.GetString(1365916054), StringDecryptor.GetString(1365916033)), FileMode.Open, FileAccess.Read)
-        Me.PosterPictureBox.Image = Image.FromStream(stream)
-        stream.Close()
+        Using stream As New FileStream(Path.Combine(Me.folder.FullName, StringDecryptor.GetString(1365916054), StringDecryptor.GetString(1365916033)), FileMode.Open, FileAccess.Read)
+            Me.PosterPictureBox.Image = New Bitmap(Image.FromStream(stream))
+        End Using
         ' The box starts with the current name, so SaveButton_Click moves the folder only when the
         ' user has edited it.
         Me.FolderNameBox.Text = Me.folder.Name
@@ -751,8 +752,8 @@ Public NotInheritable Class MediaBrowserForm
             End If
         Next
         ' SaveButton.Enabled serves as the form's pending-changes flag. Within this form only
-        ' AssignFileDialog_FileOk sets it, and MediaBrowserForm_FormClosing prompts only while it
-        ' is set.
+        ' AssignFileDialog_FileOk and PictureFileDialog_FileOk set it, and
+        ' MediaBrowserForm_FormClosing prompts only while it is set.
         Me.SaveButton.Enabled = False
     End Sub
 
@@ -777,16 +778,21 @@ Public NotInheritable Class MediaBrowserForm
 #Region "Functions/Selection Events"
     ''' <summary>
     ''' FileOk fires while the dialog is still open, before ShowDialog returns. Only the preview
-    ''' changes here; SaveButton_Click replaces the poster on disk using PictureFileDialog.FileName.
+    ''' and the pending-changes flag change here; SaveButton_Click replaces the poster on disk
+    ''' using PictureFileDialog.FileName.
     ''' </summary>
     Private Sub PictureFileDialog_FileOk(ByVal sender As Object, ByVal e As CancelEventArgs) Handles PictureFileDialog.FileOk
 
         ' The file name is read from sender by a property name held in a string, which is a
-        ' late-bound call. The stream is closed straight after loading, so the chosen file is not
+        ' late-bound call. The picture is copied into a Bitmap of its own and the stream is closed
+        ' on leaving the Using block, even when the file is no image, so the chosen file is not
         ' left open.
-        Dim stream As New FileStream(CStr(CallByName(sender, StringDecryptor.GetString(1365931285), CallType.Get)), FileMode.Open, FileAccess.Read)
-        Me.PosterPictureBox.Image = Image.FromStream(stream)
-        stream.Close()
+        Using stream As New FileStream(CStr(CallByName(sender, StringDecryptor.GetString(1365931285), CallType.Get)), FileMode.Open, FileAccess.Read)
+            Me.PosterPictureBox.Image = New Bitmap(Image.FromStream(stream))
+        End Using
+        ' Marks the picked poster as a pending change, as AssignFileDialog_FileOk does for a
+        ' replacement file.
+        Me.SaveButton.Enabled = True
     End Sub
 
     ''' <summary>
@@ -924,8 +930,8 @@ Public NotInheritable Class MediaBrowserForm
     End Sub
 
     ''' <summary>
-    ''' Prompts only while SaveButton is enabled, that is, while an assigned replacement has not yet
-    ''' been saved.
+    ''' Prompts only while SaveButton is enabled, that is, while an assigned replacement or a picked
+    ''' poster has not yet been saved.
     ''' </summary>
     Private Sub MediaBrowserForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
 
