@@ -34,7 +34,7 @@ Partial Class AboutBox
         Me.TitleLabel.Font = New System.Drawing.Font("Segoe UI", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TitleLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(102, Byte), Integer), CType(CType(102, Byte), Integer), CType(CType(102, Byte), Integer))
         Me.TitleLabel.Location = New System.Drawing.Point(138, 16)
-        Me.TitleLabel.Name = "label1"
+        Me.TitleLabel.Name = "TitleLabel"
         Me.TitleLabel.Size = New System.Drawing.Size(302, 37)
         Me.TitleLabel.TabIndex = 0
         Me.TitleLabel.Text = "JavaFREE Framework"
@@ -46,7 +46,7 @@ Partial Class AboutBox
         Me.VersionLabel.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VersionLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(102, Byte), Integer), CType(CType(102, Byte), Integer), CType(CType(102, Byte), Integer))
         Me.VersionLabel.Location = New System.Drawing.Point(143, 59)
-        Me.VersionLabel.Name = "label2"
+        Me.VersionLabel.Name = "VersionLabel"
         Me.VersionLabel.Size = New System.Drawing.Size(231, 18)
         Me.VersionLabel.TabIndex = 0
         Me.VersionLabel.Text = "Version {0}.{1:00}.{2:00}.{3:00}"
@@ -64,7 +64,7 @@ Partial Class AboutBox
         Me.Icon = CType(resourceManager.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "AboutBox2"
+        Me.Name = "AboutBox"
         Me.RightToLeftLayout = True
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -3,7 +3,7 @@ Partial Public NotInheritable Class AboutBox
         InitializeComponent()
     End Sub
 
-    Private Sub AboutBox1_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub AboutBox_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Me.VersionLabel.Text = String.Format(Me.VersionLabel.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build, My.Application.Info.Version.Revision)
     End Sub
 End Class
