@@ -28,16 +28,14 @@ Public NotInheritable Class MediaBrowserForm
     ''' </summary>
     Dim currentList As ListView
     ''' <summary>
-    ''' These fields are typed Array but hold ListViewItem(), so they are cast back with CType
-    ''' before AddRange. Each Load handler builds its own ListViewItem objects, so a row shown on
-    ''' several tabs is a separate object in each list. A ListViewItem can belong to only one
-    ''' ListView at a time.
+    ''' Each Load handler builds its own ListViewItem objects, so a row shown on several tabs is a
+    ''' separate object in each list. A ListViewItem can belong to only one ListView at a time.
     ''' </summary>
-    Dim firstCategoryItems As Array
-    Dim secondCategoryItems As Array
-    Dim thirdCategoryItems As Array
-    Dim fourthCategoryItems As Array
-    Dim fifthCategoryItems As Array
+    Dim firstCategoryItems As ListViewItem()
+    Dim secondCategoryItems As ListViewItem()
+    Dim thirdCategoryItems As ListViewItem()
+    Dim fourthCategoryItems As ListViewItem()
+    Dim fifthCategoryItems As ListViewItem()
 #End Region
 #Region "Methods"
     ''' <summary>
@@ -155,18 +153,18 @@ Public NotInheritable Class MediaBrowserForm
             New ListViewItem(New String() {StringDecryptor.GetString(1365918115), StringDecryptor.GetString(1365918125), StringDecryptor.GetString(1365918082), String.Empty}),
             New ListViewItem(New String() {StringDecryptor.GetString(1365918203), StringDecryptor.GetString(1365918183), StringDecryptor.GetString(1365918171), String.Empty}),
             New ListViewItem(New String() {StringDecryptor.GetString(1365918002), StringDecryptor.GetString(1365918014), StringDecryptor.GetString(1365917971), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365917962), StringDecryptor.GetString(1365918069), CStr(GetLinkedFileName(StringDecryptor.GetString(1365918061))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918384), StringDecryptor.GetString(1365918371), CStr(GetLinkedFileName(StringDecryptor.GetString(1365918363))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918462), StringDecryptor.GetString(1365918441), CStr(GetLinkedFileName(StringDecryptor.GetString(1365918401))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918244), StringDecryptor.GetString(1365918231), CStr(GetLinkedFileName(StringDecryptor.GetString(1365918223))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918290), StringDecryptor.GetString(1365918301), CStr(GetLinkedFileName(StringDecryptor.GetString(1365918645))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918616), StringDecryptor.GetString(1365918603), CStr(GetLinkedFileName(StringDecryptor.GetString(1365918691))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918662), StringDecryptor.GetString(1365918513), CStr(GetLinkedFileName(StringDecryptor.GetString(1365918505))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918476), StringDecryptor.GetString(1365918591), CStr(GetLinkedFileName(StringDecryptor.GetString(1365918551))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365925050), StringDecryptor.GetString(1365925029), CStr(GetLinkedFileName(StringDecryptor.GetString(1365925021))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365925088), StringDecryptor.GetString(1365925075), CStr(GetLinkedFileName(StringDecryptor.GetString(1365925064))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365924908), StringDecryptor.GetString(1365924888), CStr(GetLinkedFileName(StringDecryptor.GetString(1365924876))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365924944), StringDecryptor.GetString(1365924928), CStr(GetLinkedFileName(StringDecryptor.GetString(1365925297))), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365917962), StringDecryptor.GetString(1365918069), GetLinkedFileName(StringDecryptor.GetString(1365918061)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918384), StringDecryptor.GetString(1365918371), GetLinkedFileName(StringDecryptor.GetString(1365918363)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918462), StringDecryptor.GetString(1365918441), GetLinkedFileName(StringDecryptor.GetString(1365918401)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918244), StringDecryptor.GetString(1365918231), GetLinkedFileName(StringDecryptor.GetString(1365918223)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918290), StringDecryptor.GetString(1365918301), GetLinkedFileName(StringDecryptor.GetString(1365918645)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918616), StringDecryptor.GetString(1365918603), GetLinkedFileName(StringDecryptor.GetString(1365918691)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918662), StringDecryptor.GetString(1365918513), GetLinkedFileName(StringDecryptor.GetString(1365918505)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918476), StringDecryptor.GetString(1365918591), GetLinkedFileName(StringDecryptor.GetString(1365918551)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365925050), StringDecryptor.GetString(1365925029), GetLinkedFileName(StringDecryptor.GetString(1365925021)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365925088), StringDecryptor.GetString(1365925075), GetLinkedFileName(StringDecryptor.GetString(1365925064)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365924908), StringDecryptor.GetString(1365924888), GetLinkedFileName(StringDecryptor.GetString(1365924876)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365924944), StringDecryptor.GetString(1365924928), GetLinkedFileName(StringDecryptor.GetString(1365925297)), String.Empty}),
             New ListViewItem(New String() {StringDecryptor.GetString(1365925269), StringDecryptor.GetString(1365925252), StringDecryptor.GetString(1365925354), String.Empty}),
             New ListViewItem(New String() {StringDecryptor.GetString(1365925312), StringDecryptor.GetString(1365925171), StringDecryptor.GetString(1365925137), String.Empty}),
             New ListViewItem(New String() {StringDecryptor.GetString(1365925135), StringDecryptor.GetString(1365925246), StringDecryptor.GetString(1365925212), String.Empty}),
@@ -318,7 +316,7 @@ Public NotInheritable Class MediaBrowserForm
         }
         ' AddRange adds these same objects, so firstCategoryItems and FirstCategoryList.Items hold
         ' the same rows.
-        Me.FirstCategoryList.Items.AddRange(CType(Me.firstCategoryItems, ListViewItem()))
+        Me.FirstCategoryList.Items.AddRange(Me.firstCategoryItems)
     End Sub
 
     ''' <summary>
@@ -437,7 +435,7 @@ Public NotInheritable Class MediaBrowserForm
             New ListViewItem(New String() {StringDecryptor.GetString(1365932644), StringDecryptor.GetString(1365932628), StringDecryptor.GetString(1365932964), String.Empty}),
             New ListViewItem(New String() {StringDecryptor.GetString(1365932931), StringDecryptor.GetString(1365933043), StringDecryptor.GetString(1365933014), String.Empty})
         }
-        Me.SecondCategoryList.Items.AddRange(CType(Me.secondCategoryItems, ListViewItem()))
+        Me.SecondCategoryList.Items.AddRange(Me.secondCategoryItems)
     End Sub
 
     ''' <summary>
@@ -536,7 +534,7 @@ Public NotInheritable Class MediaBrowserForm
             New ListViewItem(New String() {StringDecryptor.GetString(1365932214), StringDecryptor.GetString(1365932192), StringDecryptor.GetString(1365932167), String.Empty}),
             New ListViewItem(New String() {StringDecryptor.GetString(1365932284), StringDecryptor.GetString(1365932270), StringDecryptor.GetString(1365932233), String.Empty})
         }
-        Me.ThirdCategoryList.Items.AddRange(CType(Me.thirdCategoryItems, ListViewItem()))
+        Me.ThirdCategoryList.Items.AddRange(Me.thirdCategoryItems)
     End Sub
 
     ''' <summary>
@@ -608,7 +606,7 @@ Public NotInheritable Class MediaBrowserForm
             New ListViewItem(New String() {StringDecryptor.GetString(1365926857), StringDecryptor.GetString(1365926714), StringDecryptor.GetString(1365926668), String.Empty}),
             New ListViewItem(New String() {StringDecryptor.GetString(1365926756), StringDecryptor.GetString(1365926737), StringDecryptor.GetString(1365933221), String.Empty})
         }
-        Me.FourthCategoryList.Items.AddRange(CType(Me.fourthCategoryItems, ListViewItem()))
+        Me.FourthCategoryList.Items.AddRange(Me.fourthCategoryItems)
     End Sub
 
     ''' <summary>
@@ -623,20 +621,20 @@ Public NotInheritable Class MediaBrowserForm
             New ListViewItem(New String() {StringDecryptor.GetString(1365921013), StringDecryptor.GetString(1365920996), StringDecryptor.GetString(1365920821), String.Empty}),
             New ListViewItem(New String() {StringDecryptor.GetString(1365920787), StringDecryptor.GetString(1365920799), StringDecryptor.GetString(1365920876), String.Empty}),
             New ListViewItem(New String() {StringDecryptor.GetString(1365920839), StringDecryptor.GetString(1365921203), StringDecryptor.GetString(1365921152), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365917962), StringDecryptor.GetString(1365918069), CStr(GetLinkedFileName(StringDecryptor.GetString(1365933005))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918384), StringDecryptor.GetString(1365918371), CStr(GetLinkedFileName(StringDecryptor.GetString(1365932816))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918462), StringDecryptor.GetString(1365918441), CStr(GetLinkedFileName(StringDecryptor.GetString(1365932919))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918244), StringDecryptor.GetString(1365918231), CStr(GetLinkedFileName(StringDecryptor.GetString(1365932890))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918290), StringDecryptor.GetString(1365918301), CStr(GetLinkedFileName(StringDecryptor.GetString(1365931193))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918616), StringDecryptor.GetString(1365918603), CStr(GetLinkedFileName(StringDecryptor.GetString(1365931164))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918662), StringDecryptor.GetString(1365918513), CStr(GetLinkedFileName(StringDecryptor.GetString(1365931235))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365918476), StringDecryptor.GetString(1365918591), CStr(GetLinkedFileName(StringDecryptor.GetString(1365931206))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365925050), StringDecryptor.GetString(1365925029), CStr(GetLinkedFileName(StringDecryptor.GetString(1365931045))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365925088), StringDecryptor.GetString(1365925075), CStr(GetLinkedFileName(StringDecryptor.GetString(1365931016))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365924908), StringDecryptor.GetString(1365924888), CStr(GetLinkedFileName(StringDecryptor.GetString(1365931116))), String.Empty}),
-            New ListViewItem(New String() {StringDecryptor.GetString(1365924944), StringDecryptor.GetString(1365924928), CStr(GetLinkedFileName(StringDecryptor.GetString(1365931440))), String.Empty})
+            New ListViewItem(New String() {StringDecryptor.GetString(1365917962), StringDecryptor.GetString(1365918069), GetLinkedFileName(StringDecryptor.GetString(1365933005)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918384), StringDecryptor.GetString(1365918371), GetLinkedFileName(StringDecryptor.GetString(1365932816)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918462), StringDecryptor.GetString(1365918441), GetLinkedFileName(StringDecryptor.GetString(1365932919)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918244), StringDecryptor.GetString(1365918231), GetLinkedFileName(StringDecryptor.GetString(1365932890)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918290), StringDecryptor.GetString(1365918301), GetLinkedFileName(StringDecryptor.GetString(1365931193)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918616), StringDecryptor.GetString(1365918603), GetLinkedFileName(StringDecryptor.GetString(1365931164)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918662), StringDecryptor.GetString(1365918513), GetLinkedFileName(StringDecryptor.GetString(1365931235)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365918476), StringDecryptor.GetString(1365918591), GetLinkedFileName(StringDecryptor.GetString(1365931206)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365925050), StringDecryptor.GetString(1365925029), GetLinkedFileName(StringDecryptor.GetString(1365931045)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365925088), StringDecryptor.GetString(1365925075), GetLinkedFileName(StringDecryptor.GetString(1365931016)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365924908), StringDecryptor.GetString(1365924888), GetLinkedFileName(StringDecryptor.GetString(1365931116)), String.Empty}),
+            New ListViewItem(New String() {StringDecryptor.GetString(1365924944), StringDecryptor.GetString(1365924928), GetLinkedFileName(StringDecryptor.GetString(1365931440)), String.Empty})
         }
-        Me.FifthCategoryList.Items.AddRange(CType(Me.fifthCategoryItems, ListViewItem()))
+        Me.FifthCategoryList.Items.AddRange(Me.fifthCategoryItems)
     End Sub
 #End Region
 #Region "Listview"
@@ -838,10 +836,9 @@ Public NotInheritable Class MediaBrowserForm
 #Region "Misc Events"
     ''' <summary>
     ''' Opens a file inside the folder and returns the path named by its first line that begins with
-    ''' a fixed prefix. That path is relative to the folder, through fileName's own directory. Typed
-    ''' Object, so callers convert with CStr.
+    ''' a fixed prefix. That path is relative to the folder, through fileName's own directory.
     ''' </summary>
-    Private Function GetLinkedFileName(ByVal fileName As String) As Object
+    Private Function GetLinkedFileName(ByVal fileName As String) As String
 
         If File.Exists(Path.Combine(Me.folder.FullName, fileName)) Then
             ' File.ReadLines reads lazily. Returning from inside For Each disposes the enumerator,
@@ -862,10 +859,9 @@ Public NotInheritable Class MediaBrowserForm
         Return StringDecryptor.GetString(1365916007)
     End Function
 
-    Private Function CheckEntry(ByVal fileName As String) As Object
+    Private Function CheckEntry(ByVal fileName As String) As Boolean
 
-        Dim result As Object = True
-        Return result
+        Return True
     End Function
 
     ''' <summary>
