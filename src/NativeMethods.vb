@@ -7,16 +7,16 @@ Public NotInheritable Class NativeMethods
         ''' </summary>
         Private _leftWidth As Integer
         Private _rightWidth As Integer
-        Private _TopHeight As Integer
-        Private _BottomHeight As Integer
+        Private _topHeight As Integer
+        Private _bottomHeight As Integer
         ''' <summary>
         ''' Parameters take top before right, unlike the field order.
         ''' </summary>
         Public Sub New(ByVal LeftWidth As Integer, ByVal TopHeight As Integer, ByVal RightWidth As Integer, ByVal BottomHeight As Integer)
             _leftWidth = LeftWidth
-            _TopHeight = TopHeight
+            _topHeight = TopHeight
             _rightWidth = RightWidth
-            _BottomHeight = BottomHeight
+            _bottomHeight = BottomHeight
 
         End Sub
 
